@@ -1,0 +1,22 @@
+Namespace My.Resources
+
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If resourceMan Is Nothing Then
+                    resourceMan = New Global.System.Resources.ResourceManager("MegaPoky_XXL_Update_1.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend ReadOnly Property pokynormal() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("pokynormal"), System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace
