@@ -39,5 +39,63 @@ namespace MegaPoky_XXL_Spielstandeditor.Tests
 				Assert.Equal("MegaPoky XXL Spielstandeditor", editor.Text);
 			}
 		}
+
+		[Fact]
+		public void NumberBoxesMoveTheirBars()
+		{
+			using (var editor = Start()) {
+				editor.EINSTlaune.Value = 30;
+				editor.EINSTgewicht.Value = 70;
+				Assert.Equal("30 30 70 70", MoodAndWeight(editor));
+			}
+		}
+
+		[Fact]
+		public void NeuSetsBothTo0()
+		{
+			using (var editor = Start()) {
+				editor.EINSTlaune.Value = 30;
+				editor.EINSTgewicht.Value = 70;
+				editor.NeuToolStripMenuItem.PerformClick();
+				Assert.Equal("0 0 0 0", MoodAndWeight(editor));
+			}
+		}
+
+		[Fact]
+		public void LadenReadsWhatSpeichernWrote()
+		{
+			using (var editor = Start()) {
+				string save = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() + ".mpsav");
+				editor.EINSTlaune.Value = 30;
+				editor.EINSTgewicht.Value = 70;
+				ChooseFile(editor.SaveFileDialog1, save);
+				editor.NeuToolStripMenuItem.PerformClick();
+				ChooseFile(editor.OpenFileDialog1, save);
+				Assert.Equal("30 30 70 70", MoodAndWeight(editor));
+			}
+		}
+
+		[Fact]
+		public void InfoOpensTheAboutDialogAndOkClosesIt()
+		{
+			using (var editor = Start()) {
+				Form dialog = null;
+				using (var timer = new Timer { Interval = 100 }) {
+					timer.Tick += (sender, e) => {
+						foreach (Form form in Application.OpenForms) {
+							if (form != editor && form.Visible) dialog = form;
+						}
+						if (dialog == null) return;
+						timer.Stop();
+						dialog.AcceptButton.PerformClick();
+					};
+					timer.Start();
+					editor.InfoToolStripMenuItem.PerformClick();
+				}
+				Assert.IsType<AboutBox1>(dialog);
+				Assert.StartsWith("Info über", dialog.Text);
+				Assert.False(dialog.Visible);
+			}
+		}
 	}
 }
