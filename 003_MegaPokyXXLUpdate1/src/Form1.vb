@@ -122,7 +122,7 @@ Public Class Form1
 
     Private Sub ToolStripTextBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         FileOpen(1, BV.Text, OpenMode.Input)
 
 
@@ -137,7 +137,7 @@ Public Class Form1
 
         If cheatart = "LÄ" Then
             Input(1, neulg)
-            NumericUpDown1.Value = NumericUpDown1.Value
+            NumericUpDown1.Value = neulg
             FileClose(1)
         End If
 
@@ -145,13 +145,13 @@ Public Class Form1
         If cheatart = "GÄ" Then
 
             Input(1, neulg)
-            NumericUpDown2.Value = NumericUpDown2.Value
+            NumericUpDown2.Value = neulg
             FileClose(1)
         End If
 
     End Sub
     Private Sub ende()
-
+        End
     End Sub
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Computer.Click
         ' Checking below 96 before adding 5 caps the result at 95 + 5 = 100.
