@@ -44,6 +44,10 @@ Public Class CheatEditorTests
             editor.Beenden.PerformClick()
             save()
             Assert.Equal("EX", File.ReadAllText(cheat))
+
+            ' With no name, a message says that nothing was saved.
+            editor.CHeatName.Text = ""
+            Assert.NotNull(CloseDialog(editor, save))
         End Using
     End Sub
 

@@ -27,49 +27,56 @@ Public Class Main
 
     ''' <summary>
     ''' Keep in step with SpeichernToolStripMenuItem_Click. OpenMode.Output replaces an existing
-    ''' file, and an empty name makes FileOpen throw.
+    ''' file. An empty or invalid name makes FileOpen throw, and a message says the file was not saved.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If resultat = "LÄ" Then
-            FileOpen(1, CHeatName.Text, OpenMode.Output)
-            ' Print adds no line break, so code and amount share one line.
-            Print(1, resultat)
-            ' The designer keeps the default range, so the amount is 0 to 100.
-            Print(1, NumericUpDown1.Value)
-            FileClose(1)
-        End If
-        If resultat = "GÄ" Then
-            FileOpen(1, CHeatName.Text, OpenMode.Output)
-            Print(1, resultat)
-            Print(1, NumericUpDown2.Value)
-            FileClose(1)
-        End If
-        If resultat = "EX" Then
-            FileOpen(1, CHeatName.Text, OpenMode.Output)
-            Print(1, resultat)
-            FileClose(1)
-        End If
-
+        Try
+            If resultat = "LÄ" Then
+                FileOpen(1, CHeatName.Text, OpenMode.Output)
+                ' Print adds no line break, so code and amount share one line.
+                Print(1, resultat)
+                ' The designer keeps the default range, so the amount is 0 to 100.
+                Print(1, NumericUpDown1.Value)
+                FileClose(1)
+            End If
+            If resultat = "GÄ" Then
+                FileOpen(1, CHeatName.Text, OpenMode.Output)
+                Print(1, resultat)
+                Print(1, NumericUpDown2.Value)
+                FileClose(1)
+            End If
+            If resultat = "EX" Then
+                FileOpen(1, CHeatName.Text, OpenMode.Output)
+                Print(1, resultat)
+                FileClose(1)
+            End If
+        Catch ex As Exception
+            MsgBox("Die Cheatdatei konnte nicht gespeichert werden: " & ex.Message, MsgBoxStyle.Critical)
+        End Try
     End Sub
 
     Private Sub SpeichernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeichernToolStripMenuItem.Click
-        If resultat = "LÄ" Then
-            FileOpen(1, CHeatName.Text, OpenMode.Output)
-            Print(1, resultat)
-            Print(1, NumericUpDown1.Value)
-            FileClose(1)
-        End If
-        If resultat = "GÄ" Then
-            FileOpen(1, CHeatName.Text, OpenMode.Output)
-            Print(1, resultat)
-            Print(1, NumericUpDown2.Value)
-            FileClose(1)
-        End If
-        If resultat = "EX" Then
-            FileOpen(1, CHeatName.Text, OpenMode.Output)
-            Print(1, resultat)
-            FileClose(1)
-        End If
+        Try
+            If resultat = "LÄ" Then
+                FileOpen(1, CHeatName.Text, OpenMode.Output)
+                Print(1, resultat)
+                Print(1, NumericUpDown1.Value)
+                FileClose(1)
+            End If
+            If resultat = "GÄ" Then
+                FileOpen(1, CHeatName.Text, OpenMode.Output)
+                Print(1, resultat)
+                Print(1, NumericUpDown2.Value)
+                FileClose(1)
+            End If
+            If resultat = "EX" Then
+                FileOpen(1, CHeatName.Text, OpenMode.Output)
+                Print(1, resultat)
+                FileClose(1)
+            End If
+        Catch ex As Exception
+            MsgBox("Die Cheatdatei konnte nicht gespeichert werden: " & ex.Message, MsgBoxStyle.Critical)
+        End Try
     End Sub
 
     ''' <summary>
