@@ -123,32 +123,39 @@ Public Class Form1
     Private Sub ToolStripTextBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
-        FileOpen(1, BV.Text, OpenMode.Input)
+        Try
+            FileOpen(1, BV.Text, OpenMode.Input)
 
 
-        Input(1, cheatart)
+            Input(1, cheatart)
 
-        If cheatart = "EX" Then
+            If cheatart = "EX" Then
+                FileClose(1)
+                ende()
+
+            End If
+
+
+            If cheatart = "LÄ" Then
+                Input(1, neulg)
+                NumericUpDown1.Value = neulg
+                FileClose(1)
+            End If
+
+
+            If cheatart = "GÄ" Then
+
+                Input(1, neulg)
+                NumericUpDown2.Value = neulg
+                FileClose(1)
+            End If
+
+        Catch ex As Exception
+            MsgBox("Der Cheat konnte nicht geladen werden: " & ex.Message, MsgBoxStyle.Critical)
+        Finally
+            ' An unknown code, or a failed Input, leaves file number 1 open otherwise.
             FileClose(1)
-            ende()
-
-        End If
-
-
-        If cheatart = "LÄ" Then
-            Input(1, neulg)
-            NumericUpDown1.Value = neulg
-            FileClose(1)
-        End If
-
-
-        If cheatart = "GÄ" Then
-
-            Input(1, neulg)
-            NumericUpDown2.Value = neulg
-            FileClose(1)
-        End If
-
+        End Try
     End Sub
     Private Sub ende()
         End
