@@ -30,6 +30,7 @@ Public Class Form1
     ''' happy one.
     ''' </summary>
     Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
+        Dim altesBild = PictureBox2.Image
         ' The bar shares the 0 to 100 range, so the value can be copied across unchanged.
         ProgressBar1.Value = NumericUpDown1.Value
         If NumericUpDown1.Value < 50 Then
@@ -85,7 +86,8 @@ Public Class Form1
                 End If
             End If
         End If
-
+        ' The picture that was replaced is released, so it holds no handle or file.
+        If altesBild IsNot PictureBox2.Image Then altesBild.Dispose()
     End Sub
 
     Private Sub NumericUpDown2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown2.ValueChanged
@@ -325,9 +327,12 @@ Public Class Form1
     Private Sub opn_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles opn.FileOk
         ' A file with fewer than two values fails on Input.
         FileOpen(1, opn.FileName, OpenMode.Input)
-        Input(1, lau)
-        Input(1, gew)
-        FileClose(1)
+        Try
+            Input(1, lau)
+            Input(1, gew)
+        Finally
+            FileClose(1)
+        End Try
 
         ' The loaded values are converted on assignment and must lie in 0 to 100, or the
         ' assignment throws.
