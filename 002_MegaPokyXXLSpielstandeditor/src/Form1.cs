@@ -52,9 +52,15 @@ namespace MegaPoky_XXL_Spielstandeditor
 		private void OpenFileDialog1_FileOk(object sender, CancelEventArgs e)
 		{
 			FileSystem.FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input);
-			FileSystem.Input(1, ref datlau);
-			FileSystem.Input(1, ref datgew);
-			FileSystem.FileClose(1);
+			try
+			{
+				FileSystem.Input(1, ref datlau);
+				FileSystem.Input(1, ref datgew);
+			}
+			finally
+			{
+				FileSystem.FileClose(1);
+			}
 
 			EINSTlaune.Value = Conversions.ToDecimal(datlau);
 			EINSTgewicht.Value = Conversions.ToDecimal(datgew);
