@@ -202,10 +202,7 @@ namespace MegaPoky_XXL_Spielstandeditor
 			//
 			//Form1
 			//
-			long _x1 = (long)6;
-			long _y1 = (long)13;
-			System.Drawing.SizeF __AutoScaleDimensions = new System.Drawing.SizeF(_x1, _y1);
-			this.AutoScaleDimensions = __AutoScaleDimensions;
+			this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 13F);
 			this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
 			this.ClientSize = new System.Drawing.Size(592, 200);
 			this.Controls.Add(GroupBox2);

@@ -3,7 +3,6 @@ using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Windows.Forms;
 using System.ComponentModel;
-// End of Imports
 
 namespace MegaPoky_XXL_Spielstandeditor
 {
