@@ -11,7 +11,7 @@ Public Class Form1
     ''' </summary>
     Dim cheatart, neulg, gew, lau
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles putzen.Click
+    Private Sub putzen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles putzen.Click
         ' Each activity checks before it steps so the value stays in 0 to 100, because assigning a
         ' Value outside that range throws. Near an edge the step is skipped rather than clipped;
         ' for example, mood 3 stays 3 here.
@@ -162,7 +162,7 @@ Public Class Form1
     Private Sub ende()
         End
     End Sub
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Computer.Click
+    Private Sub Computer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Computer.Click
         ' Checking below 96 before adding 5 caps the result at 95 + 5 = 100.
         If NumericUpDown1.Value < 96 Then
             NumericUpDown1.Value = NumericUpDown1.Value + 5
