@@ -93,27 +93,27 @@ Public Class GameTests
         Using editor = StartEditor(), game = StartGame()
             Dim cheat = NewFileName()
             editor.CHeatName.Text = cheat
-            game.BV.Text = cheat
+            game.CheatName.Text = cheat
             editor.Laune.PerformClick()
             editor.NumericUpDown1.Value = 30
             editor.Button1.PerformClick()
-            game.ToolStripMenuItem3.PerformClick()
+            game.CheatOK.PerformClick()
             Assert.Equal("30 30 50 50", MoodAndWeight(game))
 
             ' A file with an unknown code changes nothing and leaves no file open, so the next
             ' cheat is written and loaded with no message.
             File.WriteAllText(cheat, "XY")
-            game.ToolStripMenuItem3.PerformClick()
+            game.CheatOK.PerformClick()
             Assert.Equal("30 30 50 50", MoodAndWeight(game))
             editor.Gewicht.PerformClick()
             editor.NumericUpDown2.Value = 70
             Assert.Null(CloseDialog(editor, AddressOf editor.Button1.PerformClick))
-            game.ToolStripMenuItem3.PerformClick()
+            game.CheatOK.PerformClick()
             Assert.Equal("30 30 70 70", MoodAndWeight(game))
 
             ' A name with no file behind it gets a message.
-            game.BV.Text = cheat & ".fehlt"
-            Assert.NotNull(CloseDialog(game, AddressOf game.ToolStripMenuItem3.PerformClick))
+            game.CheatName.Text = cheat & ".fehlt"
+            Assert.NotNull(CloseDialog(game, AddressOf game.CheatOK.PerformClick))
             Assert.Equal("30 30 70 70", MoodAndWeight(game))
         End Using
     End Sub

@@ -51,8 +51,8 @@ Partial Class Form1
         Me.LadenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator()
         Me.BeendenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.Button()
-        Me.BV = New System.Windows.Forms.TextBox()
+        Me.CheatOK = New System.Windows.Forms.Button()
+        Me.CheatName = New System.Windows.Forms.TextBox()
         Me.opn = New System.Windows.Forms.OpenFileDialog()
         Me.sav = New System.Windows.Forms.SaveFileDialog()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -320,21 +320,21 @@ Partial Class Form1
         Me.BeendenToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.BeendenToolStripMenuItem.Text = "Beenden"
         '
-        'ToolStripMenuItem3
+        'CheatOK
         '
-        Me.ToolStripMenuItem3.Location = New System.Drawing.Point(615, 422)
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(75, 23)
-        Me.ToolStripMenuItem3.TabIndex = 26
-        Me.ToolStripMenuItem3.Text = "OK!"
-        Me.ToolStripMenuItem3.UseVisualStyleBackColor = True
+        Me.CheatOK.Location = New System.Drawing.Point(615, 422)
+        Me.CheatOK.Name = "CheatOK"
+        Me.CheatOK.Size = New System.Drawing.Size(75, 23)
+        Me.CheatOK.TabIndex = 26
+        Me.CheatOK.Text = "OK!"
+        Me.CheatOK.UseVisualStyleBackColor = True
         '
-        'BV
+        'CheatName
         '
-        Me.BV.Location = New System.Drawing.Point(509, 424)
-        Me.BV.Name = "BV"
-        Me.BV.Size = New System.Drawing.Size(100, 20)
-        Me.BV.TabIndex = 27
+        Me.CheatName.Location = New System.Drawing.Point(509, 424)
+        Me.CheatName.Name = "CheatName"
+        Me.CheatName.Size = New System.Drawing.Size(100, 20)
+        Me.CheatName.TabIndex = 27
         '
         'Form1
         '
@@ -342,8 +342,8 @@ Partial Class Form1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.DodgerBlue
         Me.ClientSize = New System.Drawing.Size(729, 475)
-        Me.Controls.Add(Me.BV)
-        Me.Controls.Add(Me.ToolStripMenuItem3)
+        Me.Controls.Add(Me.CheatName)
+        Me.Controls.Add(Me.CheatOK)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.NumericUpDown2)
@@ -414,8 +414,8 @@ Partial Class Form1
     Friend WithEvents LadenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents BeendenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.Button
-    Friend WithEvents BV As System.Windows.Forms.TextBox
+    Friend WithEvents CheatOK As System.Windows.Forms.Button
+    Friend WithEvents CheatName As System.Windows.Forms.TextBox
     Friend WithEvents opn As System.Windows.Forms.OpenFileDialog
     Friend WithEvents sav As System.Windows.Forms.SaveFileDialog
 

@@ -124,9 +124,9 @@ Public Class Form1
 
     Private Sub ToolStripTextBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub CheatOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheatOK.Click
         Try
-            FileOpen(1, BV.Text, OpenMode.Input)
+            FileOpen(1, CheatName.Text, OpenMode.Input)
 
 
             Input(1, cheatart)
