@@ -29,7 +29,7 @@ Public Class CheatEditorTests
             Dim save As Action = AddressOf editor.Button1.PerformClick
             If how = "Speichern" Then save = AddressOf editor.SpeichernToolStripMenuItem.PerformClick
             Dim cheat = NewFileName()
-            editor.CHeatName.Text = cheat
+            editor.CheatName.Text = cheat
             editor.NumericUpDown1.Value = 30
             editor.NumericUpDown2.Value = 70
 
@@ -46,7 +46,7 @@ Public Class CheatEditorTests
             Assert.Equal("EX", File.ReadAllText(cheat))
 
             ' With no name, a message says that nothing was saved.
-            editor.CHeatName.Text = ""
+            editor.CheatName.Text = ""
             Assert.NotNull(CloseDialog(editor, save))
         End Using
     End Sub

@@ -92,7 +92,7 @@ Public Class GameTests
     Public Sub CheatFromTheCheatEditorSetsMoodAndWeight()
         Using editor = StartEditor(), game = StartGame()
             Dim cheat = NewFileName()
-            editor.CHeatName.Text = cheat
+            editor.CheatName.Text = cheat
             game.CheatName.Text = cheat
             editor.Laune.PerformClick()
             editor.NumericUpDown1.Value = 30

@@ -29,7 +29,7 @@ Partial Class Main
         Me.InfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.CHeatName = New System.Windows.Forms.TextBox()
+        Me.CheatName = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Laune = New System.Windows.Forms.RadioButton()
         Me.Gewicht = New System.Windows.Forms.RadioButton()
@@ -111,12 +111,12 @@ Partial Class Main
         Me.Label1.TabIndex = 2
         Me.Label1.Text = "Cheatname:"
         '
-        'CHeatName
+        'CheatName
         '
-        Me.CHeatName.Location = New System.Drawing.Point(15, 49)
-        Me.CHeatName.Name = "CHeatName"
-        Me.CHeatName.Size = New System.Drawing.Size(570, 20)
-        Me.CHeatName.TabIndex = 3
+        Me.CheatName.Location = New System.Drawing.Point(15, 49)
+        Me.CheatName.Name = "CheatName"
+        Me.CheatName.Size = New System.Drawing.Size(570, 20)
+        Me.CheatName.TabIndex = 3
         '
         'Label2
         '
@@ -216,7 +216,7 @@ Partial Class Main
         Me.Controls.Add(Me.Gewicht)
         Me.Controls.Add(Me.Laune)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.CHeatName)
+        Me.Controls.Add(Me.CheatName)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.MenuStrip1)
@@ -248,7 +248,7 @@ Partial Class Main
     Friend WithEvents InfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents CHeatName As System.Windows.Forms.TextBox
+    Friend WithEvents CheatName As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Laune As System.Windows.Forms.RadioButton
     Friend WithEvents Gewicht As System.Windows.Forms.RadioButton

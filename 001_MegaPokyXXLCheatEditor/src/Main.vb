@@ -32,7 +32,7 @@ Public Class Main
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             If resultat = "LÄ" Then
-                FileOpen(1, CHeatName.Text, OpenMode.Output)
+                FileOpen(1, CheatName.Text, OpenMode.Output)
                 ' Print adds no line break, so code and amount share one line.
                 Print(1, resultat)
                 ' The designer keeps the default range, so the amount is 0 to 100.
@@ -40,13 +40,13 @@ Public Class Main
                 FileClose(1)
             End If
             If resultat = "GÄ" Then
-                FileOpen(1, CHeatName.Text, OpenMode.Output)
+                FileOpen(1, CheatName.Text, OpenMode.Output)
                 Print(1, resultat)
                 Print(1, NumericUpDown2.Value)
                 FileClose(1)
             End If
             If resultat = "EX" Then
-                FileOpen(1, CHeatName.Text, OpenMode.Output)
+                FileOpen(1, CheatName.Text, OpenMode.Output)
                 Print(1, resultat)
                 FileClose(1)
             End If
@@ -58,19 +58,19 @@ Public Class Main
     Private Sub SpeichernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeichernToolStripMenuItem.Click
         Try
             If resultat = "LÄ" Then
-                FileOpen(1, CHeatName.Text, OpenMode.Output)
+                FileOpen(1, CheatName.Text, OpenMode.Output)
                 Print(1, resultat)
                 Print(1, NumericUpDown1.Value)
                 FileClose(1)
             End If
             If resultat = "GÄ" Then
-                FileOpen(1, CHeatName.Text, OpenMode.Output)
+                FileOpen(1, CheatName.Text, OpenMode.Output)
                 Print(1, resultat)
                 Print(1, NumericUpDown2.Value)
                 FileClose(1)
             End If
             If resultat = "EX" Then
-                FileOpen(1, CHeatName.Text, OpenMode.Output)
+                FileOpen(1, CheatName.Text, OpenMode.Output)
                 Print(1, resultat)
                 FileClose(1)
             End If
